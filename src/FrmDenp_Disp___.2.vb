@@ -1,0 +1,5 @@
+''' <summary>
+''' All cells, header captions and sizes are set in InitializeComponent.
+''' </summary>
+Public Class FrmDenp_Disp_通常
+End Class

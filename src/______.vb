@@ -1,0 +1,7 @@
+''' <summary>
+''' Cells are defined in the designer partial; ToolboxItem lists this template in the toolbox.
+''' </summary>
+<System.ComponentModel.ToolboxItem(True)> _
+Public Class FrmDENP_Disp_受注
+
+End Class
