@@ -4,4 +4,8 @@
 <System.ComponentModel.ToolboxItem(True)> _
 Public Class FrmDENP_Disp_受注
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
 End Class

@@ -28,13 +28,13 @@ Partial Public Class mFrmDENP_DISP
         '------------------------
 
         'コントロールフィールド初期化
-        mcntFPstrMsg = ""
-        Call cntsubFP_Disp(5)                               ' スターテスパーの値を設定
+        CntFP.mcntFPstrMsg = ""
+        Call CntFP.cntsubFP_Disp(5)                               ' スターテスパーの値を設定
         MrsDENP.RowCount = intRecordCount + 1               ' 行数を変数にセット
         ' Index 0 receives the last row index and index 1 the current row index, and
         ' cntsubFP_Disp(6) is called after each update.
-        mcntFPintPbar(0) = intRecordCount
-        mcntFPintPbar(1) = 0
+        CntFP.mcntFPintPbar(0) = intRecordCount
+        CntFP.mcntFPintPbar(1) = 0
 
         '--------------------------------------------------------------------------
         '  明細表示ロジック
@@ -42,8 +42,8 @@ Partial Public Class mFrmDENP_DISP
         For intW行_Cnt = 0 To intRecordCount
 
             '表示用
-            mcntFPintPbar(1) = intW行_Cnt
-            Call cntsubFP_Disp(6)
+            CntFP.mcntFPintPbar(1) = intW行_Cnt
+            Call CntFP.cntsubFP_Disp(6)
 
             dtw行_Item = mdtbData.Rows.Item(intW行_Cnt)
 
@@ -115,9 +115,9 @@ Partial Public Class mFrmDENP_DISP
         MrsDENP.Focus()
         '------------------------
 
-        mcntFPintPbar(0) = 0
+        CntFP.mcntFPintPbar(0) = 0
         ' Index 0 is cleared before this final call, after the loop ends.
-        Call cntsubFP_Disp(6)
+        Call CntFP.cntsubFP_Disp(6)
 
     End Sub
     '***************************************
@@ -213,19 +213,19 @@ Partial Public Class mFrmDENP_DISP
         '------------------------
 
         'コントロールフィールド初期化
-        mcntFPstrMsg = ""
-        Call cntsubFP_Disp(5)                               ' スターテスパーの値を設定
+        CntFP.mcntFPstrMsg = ""
+        Call CntFP.cntsubFP_Disp(5)                               ' スターテスパーの値を設定
         MrsDENP.RowCount = intRecordCount + 1               ' 行数を変数にセット
-        mcntFPintPbar(0) = intRecordCount
-        mcntFPintPbar(1) = 0
+        CntFP.mcntFPintPbar(0) = intRecordCount
+        CntFP.mcntFPintPbar(1) = 0
         '--------------------------------------------------------------------------
         '  明細表示ロジック
         '--------------------------------------------------------------------------
         For intW行_Cnt = 0 To intRecordCount
 
             '表示用
-            mcntFPintPbar(1) = intW行_Cnt
-            Call cntsubFP_Disp(6)
+            CntFP.mcntFPintPbar(1) = intW行_Cnt
+            Call CntFP.cntsubFP_Disp(6)
 
             dtw行_Item = mdtbData.Rows.Item(intW行_Cnt)
             If CInt(dtw行_Item("DELDATE")) = 99999999 Then
@@ -270,8 +270,8 @@ Partial Public Class mFrmDENP_DISP
         MrsDENP.Focus()
         '------------------------
 
-        mcntFPintPbar(0) = 0
-        Call cntsubFP_Disp(6)
+        CntFP.mcntFPintPbar(0) = 0
+        Call CntFP.cntsubFP_Disp(6)
 
     End Sub
     '***************************************
