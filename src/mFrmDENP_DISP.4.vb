@@ -231,6 +231,9 @@ Partial Public Class mFrmDENP_DISP
         Dim Jj As Integer
         Dim blnNoDisp As Boolean = False
 
+        '強制終了（データベース接続失敗）で閉じた画面は表示処理をしない
+        If mbln強制終了 Then Exit Sub
+
         ' The panel is initialised first, because it would otherwise reset the per-key settings
         ' made below.
         CntFP.mcntFP_Init()
