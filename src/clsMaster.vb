@@ -24,57 +24,63 @@ Namespace Global.clsCommDB
         End Function
     End Class
 
+    ''' <summary>
+    ''' コード（CD）と名称（NM）を持つマスターの共通部（店舗・担当者・仕入先・部門）
+    ''' </summary>
+    Public MustInherit Class mclsINDEX
+        Inherits mclsMASTER
+        Public mintKAISYA As Integer                '会社
+        Private ReadOnly mstrTABLE As String        'マスターの表名
+
+        Protected Sub New(ByVal strTABLE As String)
+            mstrTABLE = strTABLE
+        End Sub
+
+        ''' <summary>会社のマスター（CD, NM）を dtbINDEX に読み込む</summary>
+        Public Function fncSQL_DataTable_Index_Get(ByVal dtbINDEX As DataTable) As Boolean
+            Return fncSQL_Get(dtbINDEX, "SELECT CD, NM FROM " & mstrTABLE & " WHERE KAISYA = :KAISYA ORDER BY CD", "KAISYA", mintKAISYA)
+        End Function
+    End Class
+
 End Namespace
 
 Namespace Global.clsTENPO
     ''' <summary>店舗マスター</summary>
     Public Class mclsTENPO
-        Inherits clsCommDB.mclsMASTER
-        Public mintKAISYA As Integer
-
-        ''' <summary>会社の店舗（CD, NM）を dtbINDEX に読み込む</summary>
-        Public Function fncSQL_DataTable_Index_Get(ByVal dtbINDEX As DataTable) As Boolean
-            Return fncSQL_Get(dtbINDEX, "SELECT CD, NM FROM TENPO WHERE KAISYA = :KAISYA ORDER BY CD", "KAISYA", mintKAISYA)
-        End Function
+        Inherits clsCommDB.mclsINDEX
+        Public Sub New()
+            MyBase.New("TENPO")
+        End Sub
     End Class
 End Namespace
 
 Namespace Global.clsTANTO
     ''' <summary>担当者マスター</summary>
     Public Class mclsTANTO
-        Inherits clsCommDB.mclsMASTER
-        Public mintKAISYA As Integer
-
-        ''' <summary>会社の担当者（CD, NM）を dtbINDEX に読み込む</summary>
-        Public Function fncSQL_DataTable_Index_Get(ByVal dtbINDEX As DataTable) As Boolean
-            Return fncSQL_Get(dtbINDEX, "SELECT CD, NM FROM TANTO WHERE KAISYA = :KAISYA ORDER BY CD", "KAISYA", mintKAISYA)
-        End Function
+        Inherits clsCommDB.mclsINDEX
+        Public Sub New()
+            MyBase.New("TANTO")
+        End Sub
     End Class
 End Namespace
 
 Namespace Global.clsSIIRE
     ''' <summary>仕入先マスター</summary>
     Public Class mclsSIIRE
-        Inherits clsCommDB.mclsMASTER
-        Public mintKAISYA As Integer
-
-        ''' <summary>会社の仕入先（CD, NM）を dtbINDEX に読み込む</summary>
-        Public Function fncSQL_DataTable_Index_Get(ByVal dtbINDEX As DataTable) As Boolean
-            Return fncSQL_Get(dtbINDEX, "SELECT CD, NM FROM SIIRE WHERE KAISYA = :KAISYA ORDER BY CD", "KAISYA", mintKAISYA)
-        End Function
+        Inherits clsCommDB.mclsINDEX
+        Public Sub New()
+            MyBase.New("SIIRE")
+        End Sub
     End Class
 End Namespace
 
 Namespace Global.clsBUMON
     ''' <summary>部門マスター</summary>
     Public Class mclsBUMON
-        Inherits clsCommDB.mclsMASTER
-        Public mintKAISYA As Integer
-
-        ''' <summary>会社の部門（CD, NM）を dtbINDEX に読み込む</summary>
-        Public Function fncSQL_DataTable_Index_Get(ByVal dtbINDEX As DataTable) As Boolean
-            Return fncSQL_Get(dtbINDEX, "SELECT CD, NM FROM BUMON WHERE KAISYA = :KAISYA ORDER BY CD", "KAISYA", mintKAISYA)
-        End Function
+        Inherits clsCommDB.mclsINDEX
+        Public Sub New()
+            MyBase.New("BUMON")
+        End Sub
     End Class
 End Namespace
 

@@ -135,6 +135,7 @@ Public Class JobTests
         Assert.Equal("振替(マイナス)", d("txtKUBN"))
         Assert.Equal("廃棄", d("lblCond1_Nm"))
         d = fncRun("38 12 1 20240403 3 0 24 0 0 0")
+        Assert.Equal("移動(在庫＋)伝票表示", d("lblTITLE"))
         Assert.Equal("振替(プラス)", d("txtKUBN"))
         Assert.Equal("戻入", d("lblCond1_Nm"))
     End Sub
