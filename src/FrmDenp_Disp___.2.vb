@@ -6,4 +6,5 @@ Public Class FrmDenp_Disp_通常
     Public Sub New()
         InitializeComponent()
     End Sub
+
 End Class
