@@ -72,7 +72,6 @@ Namespace Global.cntFkeyPanel86
                     Next
                 Case 5
                     mlblMSG.Text = mcntFPstrMsg
-                    mlblMSG.Refresh()
                 Case 6
                     mpbrBAR.Visible = mcntFPintPbar(0) > 0
                     If mpbrBAR.Visible Then

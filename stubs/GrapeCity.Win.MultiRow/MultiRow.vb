@@ -321,13 +321,6 @@ Public Class GcMultiRow
         Invalidate()
     End Sub
 
-    Protected Overrides Sub OnMouseWheel(ByVal e As MouseEventArgs)
-        MyBase.OnMouseWheel(e)
-        If mobjScroll.Visible Then
-            mobjScroll.Value = Math.Max(0, Math.Min(mobjScroll.Maximum - mobjScroll.LargeChange + 1, mobjScroll.Value - Math.Sign(e.Delta) * 3))
-        End If
-    End Sub
-
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         MyBase.OnPaint(e)
         If mobjTemplate Is Nothing Then Return
