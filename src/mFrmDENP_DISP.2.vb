@@ -114,14 +114,14 @@ Partial Public Class mFrmDENP_DISP
             End If
 
             'KOSU（個数）
-            If ((intKubn = 3) Or (intKubn = 4)) Then
+            If ((intKubn = 3) Or (intKubn = 4)) AndAlso CDec(drDataRow.Item("DKINN")) <> 0 Then
                 ' For KUBN 3 and 4 (値引 and 売変 in Fnc336KUBN_To_Name) the count is derived as
                 ' amount divided by unit price, not read from KOSU. For example, DKEIN 1,200 and
-                ' DKINN 300 show 4. The mask has no decimals, so 1,000 / 300 shows 3. A DKINN of 0
-                ' makes the Decimal division throw DivideByZeroException.
+                ' DKINN 300 show 4. The mask has no decimals, so 1,000 / 300 shows 3.
                 MrsDENP(intRowCnt, "KOSU").Value = Format(CDec(drDataRow.Item("DKEIN")) / CDec(drDataRow.Item("DKINN")), "####,##0")
             Else
-                ' For every KUBN other than 3 and 4, the stored KOSU is shown as it is.
+                ' For every other KUBN, and for KUBN 3 and 4 with a DKINN of 0, the stored KOSU is
+                ' shown as it is.
                 MrsDENP(intRowCnt, "KOSU").Value = Format(CInt(drDataRow.Item("KOSU")), "####,##0")
             End If
             'DKIN（単価）

@@ -623,11 +623,10 @@ Partial Public Class mFrmDENP_DISP
         ' returns.
         Me.Refresh()
         If FncSQL_DataTable_EXEC(mstrSQL) = False Then
-            Return True
+            Return False
         End If
 
-        ' The grid is cleared only after the query succeeded, so a failed query leaves the earlier
-        ' lines on screen.
+        ' The grid is cleared only after the query succeeded.
         MrsDENP.RowCount = 0
 
         intCNT = mdtbData.Rows.Count
@@ -768,6 +767,7 @@ Partial Public Class mFrmDENP_DISP
                 ' The popup is modal, and focus goes back to the function-key panel after it
                 ' closes.
                 FRM.ShowDialog()
+                FRM.Dispose()
                 FRM = Nothing
                 CntFP.cntsubFP_Focus(1)
 

@@ -104,10 +104,9 @@ Partial Public Class mFrmDENP_DISP
             If CInt(Row("SIKOSU")) <> 0 Then
                 MrsDENP(intRow, "SUB2").Value = Format(CInt(Row("SIKOSU")), "####,##0")
             End If
-            ' This runs after the error mark. On a row with DELDATE 99999999 it replaces the エラー
-            ' text in D1 with the date, and the orange colour stays. strEL_33 must have at least
-            ' nine elements, or this throws.
-            If Trim(strEL_33(8)) = "発売日" Then
+            ' This runs after the error mark. A row with DELDATE 99999999 keeps the エラー text in
+            ' D1. strEL_33 must have at least nine elements, or this throws.
+            If Trim(strEL_33(8)) = "発売日" AndAlso CInt(Row("DELDATE")) <> 99999999 Then
                 MrsDENP(intRow, "D1").Value = Format(CInt(Row("HTDATE")), "0000/00/00")
             End If
 

@@ -278,11 +278,12 @@ Partial Public Class mFrmDENP_DISP
                 ' Any read or deserialize failure is swallowed. Xml設定 keeps its previous content,
                 ' subXml_To_Array is skipped, and the file is not rewritten.
                 Try '例外処理の追加。エラーが起きても先に進む。
-                    Dim sr As New System.IO.StreamReader(strXml_File, Shift_JIS)
-                    '逆シリアル化して、インスタンスを得る
-                    Xml設定 = CType(serializer.Deserialize(sr), XmlData)
-                    'ファイルを閉じる
-                    sr.Close()
+                    Using sr As New System.IO.StreamReader(strXml_File, Shift_JIS)
+                        '逆シリアル化して、インスタンスを得る
+                        Xml設定 = CType(serializer.Deserialize(sr), XmlData)
+                        'ファイルを閉じる
+                        sr.Close()
+                    End Using
                     ' Runs only after a successful read, so the arrays reflect the file's content.
                     subXml_To_Array()
                 Catch ex As Exception

@@ -713,10 +713,10 @@ Partial Public Class mFrmDENP_DISP
             End If
 
             '-- 数量は原単価なら、[総金額/原単価]を表示
-            If Kubn = 3 Or Kubn = 4 Then
+            If (Kubn = 3 Or Kubn = 4) AndAlso CType(wkRec.Item("DKINN"), Decimal) <> 0 Then
                 ' For KUBN 3 and 4 the quantity is derived as DKEIN / DKINN rather than read from
                 ' KOSU; for example 12,500 / 300 = 41.67, shown as "42". A DKINN of 0, which is
-                ' also the NVL default, makes this Decimal division throw DivideByZeroException.
+                ' also the NVL default, shows the stored KOSU instead.
                 MrsDENP(ii, "KOSU").Value = Format(CType(wkRec.Item("DKEIN"), Decimal) / CType(wkRec.Item("DKINN"), Decimal), "####,##0")
             Else
                 MrsDENP(ii, "KOSU").Value = Format(CType(wkRec.Item("KOSU"), Integer), "####,##0")

@@ -297,7 +297,7 @@ Partial Public Class mFrmDENP_DISP
         mstrSQL_Item &= " ,NVL(A.KOSU      ,0   ) AS KOSU "
         mstrSQL_Item &= " ,NVL(A.DKINN     ,0   ) AS DKINN "
         mstrSQL_Item &= " ,NVL(A.DKEIN     ,0   ) AS DKEIN "
-        mstrSQL_Item &= " ,NVL(B.IRISUU    ,0   ) AS HSDATE "
+        mstrSQL_Item &= " ,NVL(A.HSDATE    ,0   ) AS HSDATE "
 
         mstrSQL_From = " FROM  SITZM A , SYOHN B , SIIRE C  "
 

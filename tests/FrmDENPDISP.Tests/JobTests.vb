@@ -77,7 +77,8 @@ Public Class JobTests
         subDB_Make("INSERT INTO SITZT (KAISYA,S_DATE,TENPO,KUBN,SIIRE,SEQ,DENP,DDATE,TANTO,MEMO,ITAK,SORYO,NEBIKI,TKOSU,TDKEIN,TUKEIN,DELDATE) VALUES " &
             "(1,20240402,3,3,700,11,6001,20240401,42,'値引分',1,500,100,4,1200,1600,0);" &
             "INSERT INTO SITZM (KAISYA,S_DATE,TENPO,KUBN,SIIRE,SEQ,DENP,GYO,BGYO,JAN,BUMON,KOSU,DKINN,DKEIN,UKINN,UKEIN,TOKUBAI,DELDATE) VALUES " &
-            "(1,20240402,3,3,700,11,6001,1,0,4901234567890,10,0,300,1200,400,1600,1,0);")
+            "(1,20240402,3,3,700,11,6001,1,0,4901234567890,10,0,300,1200,400,1600,1,0)," &
+            "(1,20240402,3,3,700,11,6001,2,0,777,10,2,0,500,0,0,0,0);")
         Dim d = fncRun("36 3 1 20240402 3 700 11 0 0 0")
         Assert.Equal("仕入伝票表示", d("lblTITLE"))
         Assert.Equal("値引", d("txtKUBN"))
@@ -89,6 +90,8 @@ Public Class JobTests
         ' 値引は 金額 / 単価 を数量とする
         Assert.Equal("4", d("MrsDENP(0,KOSU)"))
         Assert.Equal(" 特 売 ", d("MrsDENP(0,SUB1)"))
+        ' 単価 0 の値引行は保存された数量のまま
+        Assert.Equal("2", d("MrsDENP(1,KOSU)"))
     End Sub
 
     Private Const C_IDOU As String =
@@ -256,14 +259,15 @@ Public Class JobTests
 
     <Fact>
     Public Sub 仕入明細236()
-        subDB_Make("INSERT INTO SITZM (KAISYA,S_DATE,TENPO,KUBN,SIIRE,SEQ,DENP,GYO,BGYO,TANTO,JAN,BUMON,KOSU,DKINN,DKEIN,DELDATE) VALUES " &
-            "(1,20240411,3,1,700,91,9701,1,0,42,4901234567890,10,2,300,600,0)," &
-            "(1,20240411,3,1,700,91,9701,2,0,42,777,10,0.25,1000,250,0);")
+        subDB_Make("INSERT INTO SITZM (KAISYA,S_DATE,TENPO,KUBN,SIIRE,SEQ,DENP,GYO,BGYO,TANTO,JAN,BUMON,KOSU,DKINN,DKEIN,HSDATE,DELDATE) VALUES " &
+            "(1,20240411,3,1,700,91,9701,1,0,42,4901234567890,10,2,300,600,20240412,0)," &
+            "(1,20240411,3,1,700,91,9701,2,0,42,777,10,0.25,1000,250,0,0);")
         Dim d = fncRun("236 1 1 0 3 0 91 0 0 0")
         Assert.Equal("仕入", d("txtKUBN"))
         Assert.Equal("東京食品", d("MrsDENP(0,BUMONNM)"))
         Assert.Equal("2.00", d("MrsDENP(0,KOSU)"))
         Assert.Equal("0.25", d("MrsDENP(1,KOSU)"))
+        Assert.Equal("2024/04/12", d("MrsDENP(0,SUB2)"))
         Assert.Equal("2.25", d("txtCond5"))
         Assert.Equal("850", d("txtCond6"))
     End Sub
@@ -301,6 +305,12 @@ Public Class JobTests
         Assert.Equal("エラー", d("MrsDENP(1,D1)"))
         Assert.Equal("Orange", d("MrsDENP(1,JAN).Back"))
         Assert.NotEqual("Orange", d("MrsDENP(0,JAN).Back"))
+        ' 値引（区分 3）で単価 0 の行は保存された数量のまま
+        subDB_Make("INSERT INTO SITZT (KAISYA,S_DATE,TENPO,KUBN,SIIRE,SEQ,DENP,DELDATE) VALUES (1,20240413,3,3,700,93,9902,0);" &
+            "INSERT INTO SITZM (KAISYA,S_DATE,TENPO,KUBN,SIIRE,SEQ,DENP,GYO,BGYO,JAN,BUMON,KOSU,DKINN,DKEIN,DELDATE) VALUES " &
+            "(1,20240413,3,3,700,93,9902,1,0,777,10,2,0,600,0);")
+        d = fncRun("336 3 1 20240413 3 700 93 0 0 0")
+        Assert.Equal("2", d("MrsDENP(0,KOSU)"))
     End Sub
 
     <Fact>

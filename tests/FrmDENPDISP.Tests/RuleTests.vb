@@ -2,7 +2,7 @@ Imports System.IO
 
 '==========================================================================================
 '   ジョブが共通に頼る規則のテスト（エラー行、店舗0の商品名、画面の使用切替、明細なし、
-'   接続できないとき、SQLエラーのログ）
+'   接続できないとき、SQLエラーはログに残して閉じる）
 '==========================================================================================
 Public Class RuleTests
 
@@ -64,12 +64,12 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub 検索エラーはログに残す()
+    Public Sub 検索エラーはログに残して閉じる()
         subDB_Make("DROP TABLE HACYU;")
         Dim strLOG As String = Path.Combine(mstrDIR, "LOG", "ERR.LOG")
         File.Delete(strLOG)
         Dim d = fncRun("33 1 1 20240401 3 700 0 0 0 5001")
-        Assert.Equal("0", d("MrsDENP.RowCount"))
+        Assert.False(d.ContainsKey("lblTITLE"))
         Dim strTEXT As String = File.ReadAllText(strLOG, Shift_JIS)
         Assert.Contains("FrmDENP_DISP", strTEXT)
         Assert.Contains("FROM  HACYU A", strTEXT)
