@@ -98,7 +98,7 @@ Partial Public Class mFrmDENP_DISP
             ' The optional sections are checked in order 151, 81, 87 and each one that is present
             ' overwrites max, so the last present section decides how many title and label entries
             ' are read. With none present, max stays 10.
-            max = C_検索
+            max = 11
             strAray = Split(Xml設定.XmlEL_151, ",")
             For ii = 0 To 15
                 ' TrimEnd keeps leading spaces in these optional sections, unlike the Trim used
@@ -111,7 +111,7 @@ Partial Public Class mFrmDENP_DISP
             gbln商品組替 = False
         Else
             gbln商品組替 = True
-            max = C_選択
+            max = 12
             strAray = Split(Xml設定.XmlEL_81, ",")
             For ii = 0 To 15
                 strEL_81(ii) = strAray(ii).TrimEnd
@@ -678,8 +678,8 @@ Partial Public Class mFrmDENP_DISP
             End If
             '-- 削除データなら背景色ＯＲＡＮＧＥを設定する
             If CType(wkRec.Item("DELDATE"), Integer) = 99999999 Then
-                ' This assumes the row template has at least C_選択 + 1 cells.
-                For jj = 0 To C_選択
+                ' This assumes the row template has at least 13 cells.
+                For jj = 0 To 12
                     MrsDENP.Rows(ii).Cells(jj).Style.GradientStyle = GradientStyle.Horizontal
                 Next jj
                 MrsDENP(ii, "D1").Value = "エラー"

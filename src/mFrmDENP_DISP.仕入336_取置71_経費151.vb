@@ -60,9 +60,9 @@ Partial Public Class mFrmDENP_DISP
 
             'エラーマーク，所定項目の表示
             If CInt(drDataRow.Item("DELDATE")) = 99999999 Then
-                ' C_選択 is 12, so this clears the gradient on cell indexes 0 to 12 and lets the
-                ' orange back color below show on those cells.
-                For intColCnt = 0 To C_選択
+                ' This clears the gradient on cell indexes 0 to 12 and lets the orange back color
+                ' below show on those cells.
+                For intColCnt = 0 To 12
                     MrsDENP.Rows(intRowCnt).Cells(intColCnt).Style.GradientStyle = GrapeCity.Win.MultiRow.GradientStyle.None
                 Next
 
@@ -397,12 +397,11 @@ Partial Public Class mFrmDENP_DISP
 
             'エラーマーク，所定項目の表示
             If CInt(drDataRow.Item("DELDATE")) = 99999999 Then
-                For intColCnt = 0 To C_選択
+                For intColCnt = 0 To 12
                     MrsDENP.Rows(intRowCnt).Cells(intColCnt).Style.GradientStyle = GrapeCity.Win.MultiRow.GradientStyle.None
                 Next
 
-                ' DELDATE 99999999 is the only value flagged. C_選択 limits the gradient clearing
-                ' above to cell indexes 0 to 12.
+                ' DELDATE 99999999 is the only value flagged.
                 MrsDENP(intRowCnt, "D1").Value = "エラー"
                 MrsDENP(intRowCnt, "D1").Style.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleLeft
                 'JAN（JAN）

@@ -57,8 +57,8 @@ Partial Public Class mFrmDENP_DISP
                 MrsDENP(intW行_Cnt, "D1").Value = "エラー"
                 MrsDENP(intW行_Cnt, "D1").Style.TextAlign = MultiRowContentAlignment.MiddleLeft
 
-                ' Gradient is applied to cells 0 through C_選択 inclusive.
-                For i = 0 To C_選択
+                ' Gradient is applied to cells 0 through 12 inclusive.
+                For i = 0 To 12
                     MrsDENP.Rows(intW行_Cnt).Cells(i).Style.GradientStyle = GradientStyle.Horizontal
                 Next
                 MrsDENP(intW行_Cnt, "JAN").Style.BackColor = Color.Orange
@@ -582,9 +582,8 @@ Partial Public Class mFrmDENP_DISP
         MrsDENP.ColumnHeaders(0).Cells(8).Value = ""
         MrsDENP.ColumnHeaders(0).Cells(9).Value = ""
         MrsDENP.ColumnHeaders(0).Cells(10).Value = "仕入個数"
-        ' Named column indices are used for these two captions.
-        MrsDENP.ColumnHeaders(0).Cells(C_検索).Value = "単価"
-        MrsDENP.ColumnHeaders(0).Cells(C_選択).Value = "仕入金額"
+        MrsDENP.ColumnHeaders(0).Cells(11).Value = "単価"
+        MrsDENP.ColumnHeaders(0).Cells(12).Value = "仕入金額"
         MrsDENP.ColumnHeaders(0).Cells(13).Value = ""
         MrsDENP.ColumnHeaders(0).Cells(14).Value = "着日"
         MrsDENP.ColumnHeaders(0).Cells(15).Value = "確定日"

@@ -101,9 +101,9 @@ Partial Public Class mFrmDENP_DISP
             If CInt(dtrData.Item("TNAERR")) > 0 Then
                 MrsDENP(lngDispCNT, "D1").Value = "エラー"
                 MrsDENP(lngDispCNT, "D1").Style.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleLeft
-                ' The gradient is cleared on cells 0 to C_選択 first so the plain orange back colour
+                ' The gradient is cleared on cells 0 to 12 first so the plain orange back colour
                 ' is what gets drawn.
-                For intCOLCNT = 0 To C_選択
+                For intCOLCNT = 0 To 12
                     MrsDENP.Rows(lngDispCNT).Cells(intCOLCNT).Style.GradientStyle = GrapeCity.Win.MultiRow.GradientStyle.None
                 Next
                 MrsDENP(lngDispCNT, "JAN").Style.BackColor = Color.Orange

@@ -179,10 +179,8 @@ Partial Public Class mFrmDENP_DISP
         mudtlblArray(8) = Me.lblCond4        '条件４　
         mudtlblArray(9) = Me.lblBiko2        '備考　
         mudtlblArray(10) = Me.lblSDate        '開始日　
-        ' C_検索 and C_選択 also index the function-key panel in mfrm_Shown, where they carry F11 and
-        ' F12.
-        mudtlblArray(C_検索) = Me.lblDDate        '検索　
-        mudtlblArray(C_選択) = Me.lblDenp        '選択　
+        mudtlblArray(11) = Me.lblDDate        '検索　
+        mudtlblArray(12) = Me.lblDenp        '選択　
         mudtlblArray(13) = Me.lblCond5        '条件５　
         mudtlblArray(14) = Me.lblCond6        '条件６　
         mudtlblArray(15) = Me.lblCond7        '条件７　
@@ -199,8 +197,8 @@ Partial Public Class mFrmDENP_DISP
         mudttxtArray(8) = Me.txtCond4        '条件４　
         mudttxtArray(9) = Me.txtBiko2        '備考　
         mudttxtArray(10) = Me.txtSDate        '開始日　
-        mudttxtArray(C_検索) = Me.txtDDate        '検索　
-        mudttxtArray(C_選択) = Me.txtDenp        '選択　
+        mudttxtArray(11) = Me.txtDDate        '検索　
+        mudttxtArray(12) = Me.txtDenp        '選択　
         mudttxtArray(13) = Me.txtCond5        '条件５　
         mudttxtArray(14) = Me.txtCond6        '条件６　
         mudttxtArray(15) = Me.txtCond7        '条件７　

@@ -63,8 +63,8 @@ Partial Public Class mFrmDENP_DISP
             If CInt(Row("DELDATE")) = 99999999 Then
                 MrsDENP(intRow, "D1").Value = "エラー"
                 MrsDENP(intRow, "D1").Style.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleCenter
-                ' Cells 0 to C_選択 inclusive, which is thirteen cells (indexes 0 through 12).
-                For intLoop2 = 0 To C_選択
+                ' Cells 0 to 12 inclusive, which is thirteen cells.
+                For intLoop2 = 0 To 12
                     MrsDENP.Rows(intRow).Cells(intLoop2).Style.GradientStyle = GrapeCity.Win.MultiRow.GradientStyle.Linear
                 Next
 
@@ -482,7 +482,7 @@ Partial Public Class mFrmDENP_DISP
                 MrsDENP(intRow, "D1").Value = "エラー"
                 MrsDENP(intRow, "D1").Style.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleCenter
 
-                For intLoop2 = 0 To C_選択
+                For intLoop2 = 0 To 12
                     MrsDENP.Rows(intRow).Cells(intLoop2).Style.GradientStyle = GrapeCity.Win.MultiRow.GradientStyle.Linear
                 Next
 

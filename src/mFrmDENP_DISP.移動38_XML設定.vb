@@ -47,9 +47,9 @@ Partial Public Class mFrmDENP_DISP
                 ' D1 receives the marker text only on deleted lines. The value columns below are
                 ' still written for every line.
                 Me.MrsDENP.Item(intRow, "D1").Style.TextAlign = MultiRowContentAlignment.MiddleLeft '中段左
-                ' The gradient is cleared on cells 0 to C_選択 so the plain orange back color set
+                ' The gradient is cleared on cells 0 to 12 so the plain orange back color set
                 ' below is what shows.
-                For II = 0 To C_選択
+                For II = 0 To 12
                     Me.MrsDENP.Rows(intRow).Cells(II).Style.GradientStyle = GradientStyle.None
                 Next
                 Me.MrsDENP.Item(intRow, "JAN").Style.BackColor = Color.Orange '背景色
@@ -161,7 +161,7 @@ Partial Public Class mFrmDENP_DISP
                 '削除されている場合、ヘッダー部の伝区をセット
                 Me.MrsDENP.Item(intRow, "D1").Value = "エラー"
                 Me.MrsDENP.Item(intRow, "D1").Style.TextAlign = MultiRowContentAlignment.MiddleLeft '中段左
-                For intII = 0 To C_選択
+                For intII = 0 To 12
                     Me.MrsDENP.Rows(intRow).Cells(intII).Style.GradientStyle = GradientStyle.None
                 Next
                 Me.MrsDENP.Item(intRow, "JAN").Style.BackColor = Color.Orange '背景色

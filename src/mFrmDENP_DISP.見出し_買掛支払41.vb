@@ -185,9 +185,7 @@ Partial Public Class mFrmDENP_DISP
         ItmTemp = New FrmDenp_Disp_入払
         MrsDENP.Template = ItmTemp
 
-        ' Passes C_検索, which is 11, so the title and captions come from entry 11 of the caption
-        ' arrays.
-        subALL_Set(C_検索)
+        subALL_Set(11)
 
         For intLoopCnt = 1 To 15
             Select Case intLoopCnt
@@ -218,9 +216,7 @@ Partial Public Class mFrmDENP_DISP
         ItmTemp = New FrmDenp_Disp_通常
         MrsDENP.Template = ItmTemp
 
-        ' Passes C_選択, which is 12, so the title and captions come from entry 12 of the caption
-        ' arrays.
-        subALL_Set(C_選択)
+        subALL_Set(12)
         For intLoopCnt = 1 To 15
             Select Case intLoopCnt
                 Case 6, 7, 8, 9, 11, 13, 14, 15
@@ -265,9 +261,8 @@ Partial Public Class mFrmDENP_DISP
         mudtlblArray(8).Text = strその他4(intDENP)
         mudtlblArray(9).Text = str備考2(intDENP)
         mudtlblArray(10).Text = str処理日付(intDENP)
-        ' C_検索 and C_選択 equal 11 and 12, so these lines fill labels 11 and 12.
-        mudtlblArray(C_検索).Text = str伝票日付(intDENP)
-        mudtlblArray(C_選択).Text = str伝票番号(intDENP)
+        mudtlblArray(11).Text = str伝票日付(intDENP)
+        mudtlblArray(12).Text = str伝票番号(intDENP)
         mudtlblArray(13).Text = strその他5(intDENP)
         mudtlblArray(14).Text = strその他6(intDENP)
         mudtlblArray(15).Text = strその他7(intDENP)
