@@ -725,10 +725,10 @@ Partial Public Class mFrmDENP_DISP
         '-------------------------------------------------------------------------------
 
         '   ファンクションキー (F1(112)-F24(135))
-        If (e.KeyCode >= 112 And e.KeyCode <= 135) Then
+        If (e.KeyCode >= Keys.F1 And e.KeyCode <= Keys.F24) Then
 
             '   押されたファンクションキーを認識
-            CntFP.cntFkey_Down_Chk(e.KeyCode - 111)
+            CntFP.cntFkey_Down_Chk(e.KeyCode - Keys.F1 + 1)
         End If
         ' This is set for every key, not only F1 to F24.
         e.Handled = True
@@ -742,18 +742,18 @@ Partial Public Class mFrmDENP_DISP
         ' Only F1 (close) and F11 (popup) do anything here. F3, F5 to F8 and F12 are accepted but
         ' have no effect.
         Select Case e
-            Case 1
+            Case C_終了
                 Me.Close()    'フォームオブジェクトを閉じる
 
-            Case 3
+            Case C_中止
                 '取消は実処理無し
-            Case 5
+            Case C_印刷
 
-            Case 6
+            Case C_即印刷
 
-            Case 7
+            Case C_ＰＤＦ
 
-            Case 8
+            Case C_ＣＳＶ
 
             Case C_検索
 
@@ -769,7 +769,7 @@ Partial Public Class mFrmDENP_DISP
                 FRM.ShowDialog()
                 FRM.Dispose()
                 FRM = Nothing
-                CntFP.cntsubFP_Focus(1)
+                CntFP.cntsubFP_Focus(C_終了)
 
             Case C_選択
 

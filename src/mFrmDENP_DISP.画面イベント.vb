@@ -238,41 +238,41 @@ Partial Public Class mFrmDENP_DISP
 
         'Fkey（ファンクション）表示・・・OK
         CntFP.mcntFPintF_FUNC(0) = True
-        CntFP.mcntFPintF_FUNC(1) = True
-        Me.CntFP.mcntFPstrL_NAME(1) = "F1"
-        Me.CntFP.mcntFPstrB_NAME(1) = "戻る"
-        Me.CntFP.mcntFPcolBColor(1) = Color.LightCoral
-        Me.CntFP.mcntFPcolFColor(1) = Color.Black
+        CntFP.mcntFPintF_FUNC(C_終了) = True
+        Me.CntFP.mcntFPstrL_NAME(C_終了) = "F1"
+        Me.CntFP.mcntFPstrB_NAME(C_終了) = "戻る"
+        Me.CntFP.mcntFPcolBColor(C_終了) = Color.LightCoral
+        Me.CntFP.mcntFPcolFColor(C_終了) = Color.Black
 
-        CntFP.mcntFPintF_FUNC(3) = False
-        Me.CntFP.mcntFPstrL_NAME(3) = "F3"
-        Me.CntFP.mcntFPstrB_NAME(3) = "中止"
-        Me.CntFP.mcntFPcolBColor(3) = Color.LightPink
-        Me.CntFP.mcntFPcolFColor(3) = Color.Red
+        CntFP.mcntFPintF_FUNC(C_中止) = False
+        Me.CntFP.mcntFPstrL_NAME(C_中止) = "F3"
+        Me.CntFP.mcntFPstrB_NAME(C_中止) = "中止"
+        Me.CntFP.mcntFPcolBColor(C_中止) = Color.LightPink
+        Me.CntFP.mcntFPcolFColor(C_中止) = Color.Red
 
-        CntFP.mcntFPintF_FUNC(5) = False
-        Me.CntFP.mcntFPstrL_NAME(5) = "F5"
-        Me.CntFP.mcntFPstrB_NAME(5) = "表示"
-        Me.CntFP.mcntFPcolBColor(5) = Color.LightGray
-        Me.CntFP.mcntFPcolFColor(5) = Color.Black
+        CntFP.mcntFPintF_FUNC(C_印刷) = False
+        Me.CntFP.mcntFPstrL_NAME(C_印刷) = "F5"
+        Me.CntFP.mcntFPstrB_NAME(C_印刷) = "表示"
+        Me.CntFP.mcntFPcolBColor(C_印刷) = Color.LightGray
+        Me.CntFP.mcntFPcolFColor(C_印刷) = Color.Black
         ''=================================================
-        CntFP.mcntFPintF_FUNC(6) = False
-        Me.CntFP.mcntFPstrL_NAME(6) = "F6"
-        Me.CntFP.mcntFPstrB_NAME(6) = "即印字"
-        Me.CntFP.mcntFPcolBColor(6) = Color.LightGray
-        Me.CntFP.mcntFPcolFColor(6) = Color.Black
+        CntFP.mcntFPintF_FUNC(C_即印刷) = False
+        Me.CntFP.mcntFPstrL_NAME(C_即印刷) = "F6"
+        Me.CntFP.mcntFPstrB_NAME(C_即印刷) = "即印字"
+        Me.CntFP.mcntFPcolBColor(C_即印刷) = Color.LightGray
+        Me.CntFP.mcntFPcolFColor(C_即印刷) = Color.Black
         ''=================================================
-        CntFP.mcntFPintF_FUNC(7) = False
-        Me.CntFP.mcntFPstrL_NAME(7) = "F7"
-        Me.CntFP.mcntFPstrB_NAME(7) = "ＰＤＦ"
-        Me.CntFP.mcntFPcolBColor(7) = Color.LightGray
-        Me.CntFP.mcntFPcolFColor(7) = Color.Black
+        CntFP.mcntFPintF_FUNC(C_ＰＤＦ) = False
+        Me.CntFP.mcntFPstrL_NAME(C_ＰＤＦ) = "F7"
+        Me.CntFP.mcntFPstrB_NAME(C_ＰＤＦ) = "ＰＤＦ"
+        Me.CntFP.mcntFPcolBColor(C_ＰＤＦ) = Color.LightGray
+        Me.CntFP.mcntFPcolFColor(C_ＰＤＦ) = Color.Black
         ''=================================================
-        CntFP.mcntFPintF_FUNC(8) = False
-        Me.CntFP.mcntFPstrL_NAME(8) = "F8"
-        Me.CntFP.mcntFPstrB_NAME(8) = "ＣＳＶ"
-        Me.CntFP.mcntFPcolBColor(8) = Color.LightGray
-        Me.CntFP.mcntFPcolFColor(8) = Color.Black
+        CntFP.mcntFPintF_FUNC(C_ＣＳＶ) = False
+        Me.CntFP.mcntFPstrL_NAME(C_ＣＳＶ) = "F8"
+        Me.CntFP.mcntFPstrB_NAME(C_ＣＳＶ) = "ＣＳＶ"
+        Me.CntFP.mcntFPcolBColor(C_ＣＳＶ) = Color.LightGray
+        Me.CntFP.mcntFPcolFColor(C_ＣＳＶ) = Color.Black
 
         CntFP.mcntFPintF_FUNC(C_検索) = False
         Me.CntFP.mcntFPstrL_NAME(C_検索) = "F11"
@@ -427,7 +427,7 @@ Partial Public Class mFrmDENP_DISP
                 End Select
 
                 ' Focus goes to F1 "戻る" once the list is loaded.
-                CntFP.cntsubFP_Focus(1)  '「戻る」へフォーカス
+                CntFP.cntsubFP_Focus(C_終了)  '「戻る」へフォーカス
             Else
                 ' When FncGet_Exec returns False, the form closes with no message of its own.
                 Me.Close()

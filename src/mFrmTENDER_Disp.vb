@@ -69,8 +69,8 @@ Public Class mFrmTENDER_Disp
 
     Private Sub mfrm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         '   ファンクションキー (F1(112)-F24(135))
-        If (e.KeyCode >= 112 And e.KeyCode <= 135) Then
-            CntFP.cntFkey_Down_Chk(e.KeyCode - 111)
+        If (e.KeyCode >= Keys.F1 And e.KeyCode <= Keys.F24) Then
+            CntFP.cntFkey_Down_Chk(e.KeyCode - Keys.F1 + 1)
         End If
     End Sub
 
