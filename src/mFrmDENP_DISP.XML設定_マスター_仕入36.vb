@@ -431,10 +431,10 @@ Partial Public Class mFrmDENP_DISP
     ''' </summary>
     ''' <remarks>
     ''' </remarks>
-    Private Function FncSQL_DataTable_EXEC(ByVal mstrSQL As String) As Boolean
+    Private Function FncSQL_DataTable_EXEC(ByVal strSQL As String) As Boolean
 
         Dim blnRecord As Boolean = True
-        Dim mdtrData As OracleDataReader = Nothing
+        Dim dtrData As OracleDataReader = Nothing
 
         ' Table Clear
         mdtbData.Clear()
@@ -443,18 +443,18 @@ Partial Public Class mFrmDENP_DISP
 
             ' Set Sql
             With mcmdMate
-                .CommandText = mstrSQL
+                .CommandText = strSQL
                 .Connection = mcnnMate
             End With
 
-            mdtrData = mcmdMate.ExecuteReader()
-            mdtbData.Load(mdtrData, LoadOption.OverwriteChanges)
+            dtrData = mcmdMate.ExecuteReader()
+            mdtbData.Load(dtrData, LoadOption.OverwriteChanges)
 
         Catch ex As Exception
 
             ' The exception is only logged, not rethrown; callers find out about a failure only
             ' through the False return value.
-            gobjCommDB.psbログ出力ERR(mstrPGMID, mstrSQL, Nothing)
+            gobjCommDB.psbログ出力ERR(mstrPGMID, strSQL, Nothing)
 
             blnRecord = False
 
@@ -462,9 +462,9 @@ Partial Public Class mFrmDENP_DISP
 
         ' If ExecuteReader threw, the reader is still Nothing, so only a reader that was actually
         ' opened gets closed.
-        If mdtrData Is Nothing Then
+        If dtrData Is Nothing Then
         Else
-            mdtrData.Close()
+            dtrData.Close()
         End If
 
         FncSQL_DataTable_EXEC = blnRecord
@@ -476,10 +476,10 @@ Partial Public Class mFrmDENP_DISP
     ''' </summary>
     ''' <remarks>
     ''' </remarks>
-    Private Function FncSQL_DataTable_EXEC_Tender(ByVal mstrSQL As String) As Boolean
+    Private Function FncSQL_DataTable_EXEC_Tender(ByVal strSQL As String) As Boolean
 
         Dim blnRecord As Boolean = True
-        Dim mdtrData As OracleDataReader = Nothing
+        Dim dtrData As OracleDataReader = Nothing
 
         ' Table Clear
         mdtbData.Clear()
@@ -488,27 +488,27 @@ Partial Public Class mFrmDENP_DISP
 
             ' Set Sql
             With mcmdMate
-                .CommandText = mstrSQL
+                .CommandText = strSQL
                 .Connection = mcnnMate
             End With
 
-            mdtrData = mcmdMate.ExecuteReader()
+            dtrData = mcmdMate.ExecuteReader()
             ' mdtbtender is cleared only after ExecuteReader succeeds, so a failed query leaves
             ' the previous tender rows in place.
             mdtbtender.Clear()
-            mdtbtender.Load(mdtrData, LoadOption.OverwriteChanges)
+            mdtbtender.Load(dtrData, LoadOption.OverwriteChanges)
 
         Catch ex As Exception
 
-            gobjCommDB.psbログ出力ERR(mstrPGMID, mstrSQL, Nothing)
+            gobjCommDB.psbログ出力ERR(mstrPGMID, strSQL, Nothing)
 
             blnRecord = False
 
         End Try
 
-        If mdtrData Is Nothing Then
+        If dtrData Is Nothing Then
         Else
-            mdtrData.Close()
+            dtrData.Close()
         End If
 
         FncSQL_DataTable_EXEC_Tender = blnRecord

@@ -23,17 +23,17 @@ Partial Public Class mFrmDENP_DISP
 
     Private Sub subUrtzm334_Display()
 
-        Dim dtmDATA As DataRow
+        Dim drDATA As DataRow
         Dim intRow As Integer
         Dim intRowMax As Integer
-        Dim dblTotalKosu As Decimal
-        Dim dblTotalSOUGK As Decimal
+        Dim decTotalKosu As Decimal
+        Dim decTotalSOUGK As Decimal
 
         ' An empty table gives -1, so the grid gets 0 rows, the loop is skipped and both totals
         ' stay 0.
         intRowMax = mdtbData.Rows.Count - 1
-        dblTotalKosu = 0.0@
-        dblTotalSOUGK = 0.0@
+        decTotalKosu = 0.0@
+        decTotalSOUGK = 0.0@
 
         '-----------------------------------------------------------------------------
         'マルチROW設定処理
@@ -53,41 +53,41 @@ Partial Public Class mFrmDENP_DISP
             '進捗状況表示
             Me.CntFP.mcntFPintPbar(1) = intRow
             Me.CntFP.cntsubFP_Disp(6)
-            dtmDATA = mdtbData.Rows(intRow)
+            drDATA = mdtbData.Rows(intRow)
             'ヘッダー項目設定（１行目限定）
             If intRow = 0 Then
-                Call subUrtzm334_Display_Head(dtmDATA)
+                Call subUrtzm334_Display_Head(drDATA)
             End If
             ' Fourteen digit positions with no grouping. The trailing 0 makes a zero code show as
             ' "0".
-            MrsDENP(intRow, "JAN").Value() = Format(CLng(dtmDATA("JAN")), "#############0")
-            MrsDENP(intRow, "JANNM").Value() = CStr(dtmDATA("JANNM"))
+            MrsDENP(intRow, "JAN").Value() = Format(CLng(drDATA("JAN")), "#############0")
+            MrsDENP(intRow, "JANNM").Value() = CStr(drDATA("JANNM"))
             ' For example, 1234.5 shows as "1,234.50".
-            MrsDENP(intRow, "KOSU").Value() = Format(CDec(dtmDATA("KOSU")), "####,##0.00")
-            dblTotalKosu = dblTotalKosu + CDec(dtmDATA("KOSU"))
+            MrsDENP(intRow, "KOSU").Value() = Format(CDec(drDATA("KOSU")), "####,##0.00")
+            decTotalKosu = decTotalKosu + CDec(drDATA("KOSU"))
             '消費税刷新
-            If CInt(dtmDATA("TAXKUBN")) = 1 Then
+            If CInt(drDATA("TAXKUBN")) = 1 Then
                 MrsDENP(intRow, "DKEI").Value() = " 内税　"
-                MrsDENP(intRow, "UKIN").Value() = Format(CInt(dtmDATA("URKINS")), "####,##0")
-                MrsDENP(intRow, "UKEI").Value() = Format(CInt(dtmDATA("URKEIS")), "###,###,##0")
+                MrsDENP(intRow, "UKIN").Value() = Format(CInt(drDATA("URKINS")), "####,##0")
+                MrsDENP(intRow, "UKEI").Value() = Format(CInt(drDATA("URKEIS")), "###,###,##0")
                 ' The total adds whichever amount column the row displays. For example, lines of
                 ' 1,200 (TAXKUBN 1) and 800 (other) give 2,000. CInt throws OverflowException
                 ' above the Integer range.
-                dblTotalSOUGK = dblTotalSOUGK + CInt(dtmDATA("URKEIS"))
-                MrsDENP(intRow, "SUB2").Value() = Format(CInt(dtmDATA("NEBKS")), "###,###,##0")
+                decTotalSOUGK = decTotalSOUGK + CInt(drDATA("URKEIS"))
+                MrsDENP(intRow, "SUB2").Value() = Format(CInt(drDATA("NEBKS")), "###,###,##0")
             Else
-                MrsDENP(intRow, "UKIN").Value() = Format(CInt(dtmDATA("URKIN")), "####,##0")
-                MrsDENP(intRow, "UKEI").Value() = Format(CInt(dtmDATA("URKEI")), "###,###,##0")
-                dblTotalSOUGK = dblTotalSOUGK + CInt(dtmDATA("URKEI"))
-                MrsDENP(intRow, "SUB1").Value() = Format(CInt(dtmDATA("DENP")), "0")
-                MrsDENP(intRow, "SUB2").Value() = Format(CInt(dtmDATA("NEBK")), "###,###,##0")
+                MrsDENP(intRow, "UKIN").Value() = Format(CInt(drDATA("URKIN")), "####,##0")
+                MrsDENP(intRow, "UKEI").Value() = Format(CInt(drDATA("URKEI")), "###,###,##0")
+                decTotalSOUGK = decTotalSOUGK + CInt(drDATA("URKEI"))
+                MrsDENP(intRow, "SUB1").Value() = Format(CInt(drDATA("DENP")), "0")
+                MrsDENP(intRow, "SUB2").Value() = Format(CInt(drDATA("NEBK")), "###,###,##0")
             End If
         Next
 
         ' Totals are computed from the rows and overwrite these fields. The other display fills
         ' the same fields from the header's DATA2 and DATA3.
-        txtCond5.Text = Format(dblTotalKosu, "#,##0.00")
-        txtCond7.Text = Format(dblTotalSOUGK, "#,##0")
+        txtCond5.Text = Format(decTotalKosu, "#,##0.00")
+        txtCond7.Text = Format(decTotalSOUGK, "#,##0")
         '-----------------------------------------------------------------------------
         'マルチロー表示処理
         '-----------------------------------------------------------------------------
@@ -276,7 +276,7 @@ Partial Public Class mFrmDENP_DISP
     ''' </summary>
     Private Sub subUrtzm34_Display()
 
-        Dim dtmDATA As DataRow
+        Dim drDATA As DataRow
         Dim intRow As Integer
         Dim intRowMax As Integer
         Dim i As Integer
@@ -299,15 +299,15 @@ Partial Public Class mFrmDENP_DISP
             '進捗状況表示
             Me.CntFP.mcntFPintPbar(1) = intRow
             Me.CntFP.cntsubFP_Disp(6)
-            dtmDATA = mdtbData.Rows(intRow)
+            drDATA = mdtbData.Rows(intRow)
 
             'ヘッダー項目設定（１行目限定）
             If intRow = 0 Then
-                Call subUrtzm34_Display_Head(dtmDATA)
+                Call subUrtzm34_Display_Head(drDATA)
             End If
             ' A DELDATE of 99999999 passes the query filter but marks the line as an error. It is
             ' shaded orange and labelled, and its values are still written below.
-            If CInt(dtmDATA("DELDATE")) = 99999999 Then
+            If CInt(drDATA("DELDATE")) = 99999999 Then
 
                 ' Shades cells 0 to 12 by index, so the row template must hold at least 13 cells.
                 For i = 0 To 12
@@ -332,35 +332,35 @@ Partial Public Class mFrmDENP_DISP
                 MrsDENP(intRow, "SUB2").style.BackColor = Color.Orange
 
             End If
-            MrsDENP(intRow, "JAN").Value() = Format(CLng(dtmDATA("JAN")), "#############0")
-            MrsDENP(intRow, "JANNM").Value() = CStr(dtmDATA("JANNM"))
-            MrsDENP(intRow, "BUMON").Value() = Format(CInt(dtmDATA("BUMON")), "###0")
-            MrsDENP(intRow, "BUMONNM").Value() = CStr(dtmDATA("BUMONNM"))
+            MrsDENP(intRow, "JAN").Value() = Format(CLng(drDATA("JAN")), "#############0")
+            MrsDENP(intRow, "JANNM").Value() = CStr(drDATA("JANNM"))
+            MrsDENP(intRow, "BUMON").Value() = Format(CInt(drDATA("BUMON")), "###0")
+            MrsDENP(intRow, "BUMONNM").Value() = CStr(drDATA("BUMONNM"))
             ' The sale label is written only for nonzero TOKUBAI. Otherwise SUB1 is not touched.
-            If CInt(dtmDATA("TOKUBAI")) <> 0 Then
+            If CInt(drDATA("TOKUBAI")) <> 0 Then
                 MrsDENP(intRow, "SUB1").Value() = " 特 売 "
             End If
             ' Quantity goes through CInt here, so fractions are rounded to an even neighbour, for
             ' example 2.5 shows as 2. The other display keeps two decimals.
-            MrsDENP(intRow, "KOSU").Value() = Format(CInt(dtmDATA("KOSU")), "####,##0")
+            MrsDENP(intRow, "KOSU").Value() = Format(CInt(drDATA("KOSU")), "####,##0")
             '消費税刷新
-            If CInt(dtmDATA("TAXKUBN")) = 1 Then
+            If CInt(drDATA("TAXKUBN")) = 1 Then
                 MrsDENP(intRow, "DKEI").Value() = " 内税　"
-                MrsDENP(intRow, "UKIN").Value() = Format(CInt(dtmDATA("URKINS")), "####,##0")
-                MrsDENP(intRow, "UKEI").Value() = Format(CInt(dtmDATA("URKEIS")), "###,###,##0")
-                MrsDENP(intRow, "SUB2").Value() = Format(CInt(dtmDATA("NEBKS")), "###,###,##0")
+                MrsDENP(intRow, "UKIN").Value() = Format(CInt(drDATA("URKINS")), "####,##0")
+                MrsDENP(intRow, "UKEI").Value() = Format(CInt(drDATA("URKEIS")), "###,###,##0")
+                MrsDENP(intRow, "SUB2").Value() = Format(CInt(drDATA("NEBKS")), "###,###,##0")
             Else
                 ' TAXKUBN 0 is labelled external tax. Any value other than 0 or 1 is labelled
                 ' non-taxable.
-                If CInt(dtmDATA("TAXKUBN")) = 0 Then
+                If CInt(drDATA("TAXKUBN")) = 0 Then
                     MrsDENP(intRow, "DKEI").Value() = " 外税　"
                 Else
                     MrsDENP(intRow, "DKEI").Value() = " 非課税　"
                 End If
 
-                MrsDENP(intRow, "UKIN").Value() = Format(CInt(dtmDATA("URKIN")), "####,##0")
-                MrsDENP(intRow, "UKEI").Value() = Format(CInt(dtmDATA("URKEI")), "###,###,##0")
-                MrsDENP(intRow, "SUB2").Value() = Format(CInt(dtmDATA("NEBK")), "###,###,##0")
+                MrsDENP(intRow, "UKIN").Value() = Format(CInt(drDATA("URKIN")), "####,##0")
+                MrsDENP(intRow, "UKEI").Value() = Format(CInt(drDATA("URKEI")), "###,###,##0")
+                MrsDENP(intRow, "SUB2").Value() = Format(CInt(drDATA("NEBK")), "###,###,##0")
             End If
         Next
 

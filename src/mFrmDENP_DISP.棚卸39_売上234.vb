@@ -67,7 +67,7 @@ Partial Public Class mFrmDENP_DISP
 
     Private Sub subTnatz39_Display()
 
-        Dim lngDispCNT As Integer
+        Dim intDispCNT As Integer
         Dim dtrData As DataRow
         Dim intROWCount As Integer
         Dim intCOLCNT As Integer
@@ -87,59 +87,59 @@ Partial Public Class mFrmDENP_DISP
         CntFP.mcntFPintPbar(0) = intROWCount
         CntFP.mcntFPintPbar(1) = 0
 
-        For lngDispCNT = 0 To intROWCount
+        For intDispCNT = 0 To intROWCount
             '画面表示
-            CntFP.mcntFPintPbar(1) = lngDispCNT
+            CntFP.mcntFPintPbar(1) = intDispCNT
             CntFP.cntsubFP_Disp(6)
-            dtrData = mdtbData.Rows(lngDispCNT)
+            dtrData = mdtbData.Rows(intDispCNT)
             '店舗名称、伝票区分、伝票番号のセット
-            If lngDispCNT = 0 Then
+            If intDispCNT = 0 Then
                 subTnatz39_Display_Head(dtrData)
             End If
 
             'エラーの時は、オレンジで表示
             If CInt(dtrData.Item("TNAERR")) > 0 Then
-                MrsDENP(lngDispCNT, "D1").Value = "エラー"
-                MrsDENP(lngDispCNT, "D1").Style.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleLeft
+                MrsDENP(intDispCNT, "D1").Value = "エラー"
+                MrsDENP(intDispCNT, "D1").Style.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleLeft
                 ' The gradient is cleared on cells 0 to 12 first so the plain orange back colour
                 ' is what gets drawn.
                 For intCOLCNT = 0 To 12
-                    MrsDENP.Rows(lngDispCNT).Cells(intCOLCNT).Style.GradientStyle = GrapeCity.Win.MultiRow.GradientStyle.None
+                    MrsDENP.Rows(intDispCNT).Cells(intCOLCNT).Style.GradientStyle = GrapeCity.Win.MultiRow.GradientStyle.None
                 Next
-                MrsDENP(lngDispCNT, "JAN").Style.BackColor = Color.Orange
-                MrsDENP(lngDispCNT, "JANNM").Style.BackColor = Color.Orange
-                MrsDENP(lngDispCNT, "BUMON").Style.BackColor = Color.Orange
-                MrsDENP(lngDispCNT, "BUMONNM").Style.BackColor = Color.Orange
-                MrsDENP(lngDispCNT, "SUB1").Style.BackColor = Color.Orange
-                MrsDENP(lngDispCNT, "D1").Style.BackColor = Color.Orange
-                MrsDENP(lngDispCNT, "D2").Style.BackColor = Color.Orange
-                MrsDENP(lngDispCNT, "KOSU").Style.BackColor = Color.Orange
-                MrsDENP(lngDispCNT, "DKIN").Style.BackColor = Color.Orange
-                MrsDENP(lngDispCNT, "DKEI").Style.BackColor = Color.Orange
-                MrsDENP(lngDispCNT, "UKIN").Style.BackColor = Color.Orange
-                MrsDENP(lngDispCNT, "UKEI").Style.BackColor = Color.Orange
-                MrsDENP(lngDispCNT, "SUB2").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "JAN").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "JANNM").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "BUMON").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "BUMONNM").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "SUB1").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "D1").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "D2").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "KOSU").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "DKIN").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "DKEI").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "UKIN").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "UKEI").Style.BackColor = Color.Orange
+                MrsDENP(intDispCNT, "SUB2").Style.BackColor = Color.Orange
             End If
             'JAN
-            MrsDENP(lngDispCNT, "JAN").Value = Format(CLng(dtrData.Item("JAN")), "#############0")
+            MrsDENP(intDispCNT, "JAN").Value = Format(CLng(dtrData.Item("JAN")), "#############0")
             'JAN名称
-            MrsDENP(lngDispCNT, "JANNM").Value = CStr(dtrData.Item("JANNM"))
+            MrsDENP(intDispCNT, "JANNM").Value = CStr(dtrData.Item("JANNM"))
             '部門
-            MrsDENP(lngDispCNT, "BUMON").Value = Format(CInt(dtrData.Item("BUMON")), "###0")
+            MrsDENP(intDispCNT, "BUMON").Value = Format(CInt(dtrData.Item("BUMON")), "###0")
             '部門名称
-            MrsDENP(lngDispCNT, "BUMONNM").Value = CStr(dtrData.Item("BUMONNM"))
+            MrsDENP(intDispCNT, "BUMONNM").Value = CStr(dtrData.Item("BUMONNM"))
             '数量
-            MrsDENP(lngDispCNT, "KOSU").Value = Format(CInt(dtrData.Item("KOSU")), "####,##0")
+            MrsDENP(intDispCNT, "KOSU").Value = Format(CInt(dtrData.Item("KOSU")), "####,##0")
             '売簿金額
-            MrsDENP(lngDispCNT, "DKIN").Value = Format(CInt(dtrData.Item("DKIN")), "####,##0")
+            MrsDENP(intDispCNT, "DKIN").Value = Format(CInt(dtrData.Item("DKIN")), "####,##0")
             '売簿消費税
-            MrsDENP(lngDispCNT, "DKEI").Value = Format(CInt(dtrData.Item("DKEI")), "####,###,##0")
+            MrsDENP(intDispCNT, "DKEI").Value = Format(CInt(dtrData.Item("DKEI")), "####,###,##0")
             '売価金額
-            MrsDENP(lngDispCNT, "UKIN").Value = Format(CInt(dtrData.Item("UKIN")), "####,##0")
+            MrsDENP(intDispCNT, "UKIN").Value = Format(CInt(dtrData.Item("UKIN")), "####,##0")
             '売価消費税
-            MrsDENP(lngDispCNT, "UKEI").Value = Format(CInt(dtrData.Item("UKEI")), "####,###,##0")
+            MrsDENP(intDispCNT, "UKEI").Value = Format(CInt(dtrData.Item("UKEI")), "####,###,##0")
             'エラー内容
-            MrsDENP(lngDispCNT, "SUB1").Value = Fnc39TNAERR_To_Name(CInt(dtrData.Item("TNAERR")))
+            MrsDENP(intDispCNT, "SUB1").Value = Fnc39TNAERR_To_Name(CInt(dtrData.Item("TNAERR")))
 
         Next
         '画面表示
@@ -293,7 +293,7 @@ Partial Public Class mFrmDENP_DISP
     ''' </summary>
     Private Sub subUrtzm234_Display()
 
-        Dim lngDispCNT As Integer
+        Dim intDispCNT As Integer
         Dim dtrData As DataRow
         Dim intROWCount As Integer
         Dim dclKOSU As Decimal = 0  '数量
@@ -312,53 +312,53 @@ Partial Public Class mFrmDENP_DISP
         CntFP.mcntFPintPbar(0) = intROWCount
         CntFP.mcntFPintPbar(1) = 0
 
-        For lngDispCNT = 0 To intROWCount
+        For intDispCNT = 0 To intROWCount
             '画面表示
-            CntFP.mcntFPintPbar(1) = lngDispCNT
+            CntFP.mcntFPintPbar(1) = intDispCNT
             CntFP.cntsubFP_Disp(6)
-            dtrData = mdtbData.Rows(lngDispCNT)
+            dtrData = mdtbData.Rows(intDispCNT)
 
             '店舗名称、伝票区分、伝票番号のセット
-            If lngDispCNT = 0 Then
+            If intDispCNT = 0 Then
                 subUrtzm234_Display_Head(dtrData)
             End If
 
             'JAN
-            MrsDENP(lngDispCNT, "JAN").Value = Format(CLng(dtrData.Item("KYAKU")), "#############0")
+            MrsDENP(intDispCNT, "JAN").Value = Format(CLng(dtrData.Item("KYAKU")), "#############0")
             'JAN名称
-            MrsDENP(lngDispCNT, "JANNM").Value = CStr(dtrData.Item("KYAKUNM"))
+            MrsDENP(intDispCNT, "JANNM").Value = CStr(dtrData.Item("KYAKUNM"))
             '数量
-            MrsDENP(lngDispCNT, "KOSU").Value = Format(CDec(dtrData.Item("KOSU")), "####,##0.00")
+            MrsDENP(intDispCNT, "KOSU").Value = Format(CDec(dtrData.Item("KOSU")), "####,##0.00")
             ' The quantity stays Decimal, so fractional amounts keep two places in both the cell
             ' and the total.
             dclKOSU = dclKOSU + CDec(dtrData.Item("KOSU"))
             '売価消費税額
             If CInt(dtrData.Item("TAXKUBN")) = 1 Then           '内・外・非課税区分
                 ' Each label ends with an ideographic space (U+3000).
-                MrsDENP(lngDispCNT, "DKEI").Value = " 内税" & ChrW(&H3000)
+                MrsDENP(intDispCNT, "DKEI").Value = " 内税" & ChrW(&H3000)
                 '売価金額
-                MrsDENP(lngDispCNT, "UKIN").Value = Format(CInt(dtrData.Item("URKINS")), "####,##0")
+                MrsDENP(intDispCNT, "UKIN").Value = Format(CInt(dtrData.Item("URKINS")), "####,##0")
                 '売価消費税額
-                MrsDENP(lngDispCNT, "UKEI").Value = Format(CInt(dtrData.Item("URKEIS")), "###,###,##0")
+                MrsDENP(intDispCNT, "UKEI").Value = Format(CInt(dtrData.Item("URKEIS")), "###,###,##0")
                 ' The tax total adds whichever tax column the row displays, so it always matches
                 ' the visible cells. CInt throws an OverflowException for amounts outside the
                 ' Integer range.
                 dclUKEI = dclUKEI + CInt(dtrData.Item("URKEIS"))
                 '値引金額
-                MrsDENP(lngDispCNT, "SUB2").Value = Format(CInt(dtrData.Item("NEBKS")), "###,###,##0")
+                MrsDENP(intDispCNT, "SUB2").Value = Format(CInt(dtrData.Item("NEBKS")), "###,###,##0")
             Else
                 If CInt(dtrData.Item("TAXKUBN")) = 0 Then
-                    MrsDENP(lngDispCNT, "DKEI").Value = " 外税" & ChrW(&H3000)
+                    MrsDENP(intDispCNT, "DKEI").Value = " 外税" & ChrW(&H3000)
                 Else
-                    MrsDENP(lngDispCNT, "DKEI").Value = " 非課税" & ChrW(&H3000)
+                    MrsDENP(intDispCNT, "DKEI").Value = " 非課税" & ChrW(&H3000)
                 End If
                 '売価金額
-                MrsDENP(lngDispCNT, "UKIN").Value = Format(CInt(dtrData.Item("URKIN")), "####,##0")
+                MrsDENP(intDispCNT, "UKIN").Value = Format(CInt(dtrData.Item("URKIN")), "####,##0")
                 '売価消費税額
-                MrsDENP(lngDispCNT, "UKEI").Value = Format(CInt(dtrData.Item("URKEI")), "###,###,##0")
+                MrsDENP(intDispCNT, "UKEI").Value = Format(CInt(dtrData.Item("URKEI")), "###,###,##0")
                 dclUKEI = dclUKEI + CInt(dtrData.Item("URKEI"))
                 '値引金額
-                MrsDENP(lngDispCNT, "SUB2").Value = Format(CInt(dtrData.Item("NEBK")), "###,###,##0")
+                MrsDENP(intDispCNT, "SUB2").Value = Format(CInt(dtrData.Item("NEBK")), "###,###,##0")
             End If
 
         Next

@@ -19,7 +19,7 @@ Partial Public Class mFrmDENP_DISP
 
     ''============================================================================
     ''============================================================================
-    Private Sub mFrmDEBP_GET_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub mfrm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ''初期設定TABLEに更新・・・OK
         gobjCommDB.Xml初期設定.Xml担当者 = Format(glngIni担当者, "00000")
@@ -226,7 +226,7 @@ Partial Public Class mFrmDENP_DISP
 
     Private Sub mfrm_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
 
-        Dim Jj As Integer
+        Dim intCntx As Integer
         Dim blnNoDisp As Boolean = False
 
         '強制終了（データベース接続失敗）で閉じた画面は表示処理をしない
@@ -288,8 +288,8 @@ Partial Public Class mFrmDENP_DISP
 
         ' Fkey is a snapshot of keys 1 to 24 taken here. Enable flags changed later by the XML
         ' read or the per-type routines do not reach Fkey unless it is copied again.
-        For Jj = 1 To 24
-            Fkey(Jj) = CntFP.mcntFPintF_FUNC(Jj)
+        For intCntx = 1 To 24
+            Fkey(intCntx) = CntFP.mcntFPintF_FUNC(intCntx)
         Next
 
         Call subLOCAL_XML_Get()

@@ -377,7 +377,7 @@ Partial Public Class mFrmDENP_DISP
         Dim Row       As DataRow
         Dim intRecCnt As Integer
         Dim intRecMax As Integer
-        Dim lngForCol As Integer
+        Dim intForCol As Integer
 
         ' An empty table gives -1. The grid then gets 0 rows, the loop is skipped, and the header
         ' fields keep their earlier text.
@@ -411,10 +411,10 @@ Partial Public Class mFrmDENP_DISP
             If CInt(Row("DELDATE")) = 99999999 Then
                 ' The gradient applies to the first eight cells by index, and the orange to the
                 ' eight named cells below.
-                For lngForCol = 0 To 7
+                For intForCol = 0 To 7
                     'グラデーション
-                    MrsDENP.Rows(intRecCnt).Cells(lngForCol).Style.GradientStyle = GrapeCity.Win.MultiRow.GradientStyle.Horizontal
-                Next lngForCol
+                    MrsDENP.Rows(intRecCnt).Cells(intForCol).Style.GradientStyle = GrapeCity.Win.MultiRow.GradientStyle.Horizontal
+                Next intForCol
                 MrsDENP.Item(intRecCnt, "SIIRE").Style.BackColor = Color.Orange
                 MrsDENP.Item(intRecCnt, "SIIRENM").Style.BackColor = Color.Orange
                 MrsDENP.Item(intRecCnt, "KAMOKU").Style.BackColor = Color.Orange
