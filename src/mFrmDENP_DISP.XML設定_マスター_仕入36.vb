@@ -262,7 +262,6 @@ Partial Public Class mFrmDENP_DISP
     ''' </remarks>
     Private Sub subMF_Index_Get_Tenpo()
 
-        Dim cls As clsTENPO.mclsTENPO = gobjTenpo
         Dim wkColumns(0) As DataColumn
 
         ' Columns.Add throws DuplicateNameException if "CD" already exists, so each of these table
@@ -275,12 +274,9 @@ Partial Public Class mFrmDENP_DISP
         '------------------------------------------------------------------------------------
         '-- 会社を設定
         '------------------------------------------------------------------------------------
-        cls.mintKAISYA = gintIni会社
+        gobjTenpo.mintKAISYA = gintIni会社
 
-        Call cls.fncSQL_DataTable_Index_Get(gdtbTENPO)
-
-        ' This clears only the local variable; the shared gobjTenpo object stays alive.
-        cls = Nothing
+        Call gobjTenpo.fncSQL_DataTable_Index_Get(gdtbTENPO)
 
     End Sub
 
@@ -295,7 +291,6 @@ Partial Public Class mFrmDENP_DISP
     ''' </remarks>
     Private Sub subMF_Index_Get_Siire()
 
-        Dim cls As clsSIIRE.mclsSIIRE = gobjSiire
         Dim wkColumns(0) As DataColumn
 
         '------------------------------------------------------------------------------------
@@ -309,11 +304,9 @@ Partial Public Class mFrmDENP_DISP
         '------------------------------------------------------------------------------------
         '-- 会社を設定
         '------------------------------------------------------------------------------------
-        cls.mintKAISYA = gintIni会社
+        gobjSiire.mintKAISYA = gintIni会社
 
-        Call cls.fncSQL_DataTable_Index_Get(gdtbSIIRE)
-
-        cls = Nothing
+        Call gobjSiire.fncSQL_DataTable_Index_Get(gdtbSIIRE)
 
 
     End Sub
@@ -329,7 +322,6 @@ Partial Public Class mFrmDENP_DISP
     ''' </remarks>
     Private Sub subMF_Index_Get_Tanto()
 
-        Dim cls As clsTANTO.mclsTANTO = gobjTanto
         Dim wkColumns(0) As DataColumn
 
         '------------------------------------------------------------------------------------
@@ -343,11 +335,9 @@ Partial Public Class mFrmDENP_DISP
         '------------------------------------------------------------------------------------
         '-- 会社を設定
         '------------------------------------------------------------------------------------
-        cls.mintKAISYA = gintIni会社
+        gobjTanto.mintKAISYA = gintIni会社
 
-        Call cls.fncSQL_DataTable_Index_Get(gdtbTANTO)
-
-        cls = Nothing
+        Call gobjTanto.fncSQL_DataTable_Index_Get(gdtbTANTO)
 
     End Sub
 
@@ -362,7 +352,6 @@ Partial Public Class mFrmDENP_DISP
     ''' </remarks>
     Private Sub subMF_Index_Get_Bumon()
 
-        Dim cls As clsBUMON.mclsBUMON = gobjBumon
         Dim wkColumns(0) As DataColumn
 
         '------------------------------------------------------------------------------------
@@ -376,11 +365,9 @@ Partial Public Class mFrmDENP_DISP
         '------------------------------------------------------------------------------------
         '-- 会社を設定
         '------------------------------------------------------------------------------------
-        cls.mintKaisya = gintIni会社
+        gobjBumon.mintKaisya = gintIni会社
 
-        Call cls.fncSQL_DataTable_Index_Get(gdtbBUMON)
-
-        cls = Nothing
+        Call gobjBumon.fncSQL_DataTable_Index_Get(gdtbBUMON)
 
     End Sub
 
@@ -395,7 +382,6 @@ Partial Public Class mFrmDENP_DISP
     ''' </remarks>
     Private Sub subMF_Index_Get_SName()
 
-        Dim cls As clsSNAME.mclsSNAME = gobjSName
         Dim wkColumns(1) As DataColumn
 
         '------------------------------------------------------------------------------------
@@ -412,11 +398,9 @@ Partial Public Class mFrmDENP_DISP
         '------------------------------------------------------------------------------------
         '-- 会社を設定
         '------------------------------------------------------------------------------------
-        cls.mintKaisya = gintIni会社
+        gobjSName.mintKaisya = gintIni会社
 
-        Call cls.fncSQL_DataTable_Index_Get(gdtbSNAME)
-
-        cls = Nothing
+        Call gobjSName.fncSQL_DataTable_Index_Get(gdtbSNAME)
 
     End Sub
 

@@ -17,13 +17,12 @@ Partial Public Class mFrmDENP_DISP
     ''''-------------------------------------------------------------------------------------
     Private Sub subSitzm336_Display()
         Dim intRowCnt As Integer
-        Dim intDataCnt As Integer
         Dim intColCnt As Integer
         Dim drDataRow As DataRow
         Dim intKubn As Integer
 
         '表示最大行数設定（追加面事項入力行数分）
-        Dim intRowMax As Integer = CInt(mdtbData.Rows.Count - 1)
+        Dim intRowMax As Integer = mdtbData.Rows.Count - 1
 
         'ワークシート非表示
         MrsDENP.Visible = False
@@ -358,12 +357,11 @@ Partial Public Class mFrmDENP_DISP
 
     Private Sub subTrtzm71_Display()
         Dim intRowCnt As Integer
-        Dim intDataCnt As Integer
         Dim intColCnt As Integer
         Dim drDataRow As DataRow
 
         '表示最大行数設定（追加面事項入力行数分）
-        Dim intRowMax As Integer = CInt(mdtbData.Rows.Count - 1)
+        Dim intRowMax As Integer = mdtbData.Rows.Count - 1
 
         'ワークシート非表示
         MrsDENP.Visible = False
@@ -500,8 +498,6 @@ Partial Public Class mFrmDENP_DISP
     ''''-------------------------------------------------------------------------------------
     Private Sub subTrtzm71_Display_Head(ByVal Row As DataRow)
 
-        Dim objKmf As clsKMF.mclsKMF
-
         ''-- 区分
         txtKUBN.Text = Fnc71KUBN_To_Name(CInt(Row.Item("KUBN")))
 
@@ -512,14 +508,14 @@ Partial Public Class mFrmDENP_DISP
         ' The customer code is read as Long with a 13-digit mask, wider than the Integer fields on
         ' this slip.
         txtCond1.Text() = Format(CLng(Row.Item("KYAKU")), "############0")
-        objKmf = gobjKmf
         ' The company and customer code must be set before fncKmf_Check, and the name is read only
         ' after that call. gobjKmf must already be assigned when this runs.
-        objKmf.mintKaisya = gintInKaisya
-        objKmf.mlngCd = CLng(Row.Item("KYAKU"))
-        objKmf.fncKmf_Check()
-        Me.lblCond1_Nm.Text() = objKmf.mstrKmf_Name
-        objKmf = Nothing
+        With gobjKmf
+            .mintKaisya = gintInKaisya
+            .mlngCd = CLng(Row.Item("KYAKU"))
+            .fncKmf_Check()
+            Me.lblCond1_Nm.Text() = .mstrKmf_Name
+        End With
 
 
         ''-- 担当者

@@ -310,12 +310,9 @@ Partial Public Class mFrmDENP_DISP
     Private Function fncTENPO_Get(ByVal intTENPO As Integer) As String
         Dim drwTENPO As DataRow
 
-        Dim fvalK(0) As Object
-        '初期処理
-        fvalK(0) = intTENPO
         ' DataRowCollection.Find needs a primary key on gdtbTENPO and throws if none is defined;
         ' an unknown store code yields an empty name.
-        drwTENPO = gdtbTENPO.Rows.Find(fvalK(0))
+        drwTENPO = gdtbTENPO.Rows.Find(intTENPO)
         If drwTENPO Is Nothing Then
             Return ""
         End If
@@ -328,13 +325,10 @@ Partial Public Class mFrmDENP_DISP
     '------------------------------------------------------------------------------------
     Private Function FncTANTO_Get(ByVal lngTANTO As Long) As String
         Dim drwTantoM As DataRow
-        Dim fvalK(0) As Object
 
-        '初期処理
-        fvalK(0) = lngTANTO
         ' DataRowCollection.Find needs a primary key on gdtbTANTO and throws if none is defined;
         ' an unknown staff code yields an empty name.
-        drwTantoM = gdtbTANTO.Rows.Find(fvalK(0))
+        drwTantoM = gdtbTANTO.Rows.Find(lngTANTO)
         If drwTantoM Is Nothing Then
             Return ""
         End If
@@ -358,8 +352,7 @@ Partial Public Class mFrmDENP_DISP
 
         ' Each caption routine builds a new template, so captions are written after assigning it;
         ' captions set earlier would belong to the replaced template.
-        Dim rTemp33 As FrmDenp_Disp_通常 = New FrmDenp_Disp_通常()     ' Templateの生成
-        MrsDENP.Template = rTemp33
+        MrsDENP.Template = New FrmDenp_Disp_通常()     ' Templateの生成
         'プロパティー
         Call subALL_Set(表示G.商品発注33)
 
@@ -396,8 +389,7 @@ Partial Public Class mFrmDENP_DISP
         Dim intWK As Integer
 
 
-        Dim rTemp34 As FrmDenp_Disp_通常 = New FrmDenp_Disp_通常()     ' Templateの生成
-        MrsDENP.Template = rTemp34
+        MrsDENP.Template = New FrmDenp_Disp_通常()     ' Templateの生成
         'プロパティー
         Call subALL_Set(表示G.売上掛売34)
         For intWK = 1 To 15
@@ -426,8 +418,7 @@ Partial Public Class mFrmDENP_DISP
     '***************************************
     Private Sub subUrtzm234_Name_Disp()
         Dim intWK As Integer
-        Dim rTemp34 As FrmDenp_Disp_通常 = New FrmDenp_Disp_通常()     ' Templateの生成
-        MrsDENP.Template = rTemp34
+        MrsDENP.Template = New FrmDenp_Disp_通常()     ' Templateの生成
         'プロパティー
         Call subALL_Set(表示G.売上掛売34)
         '名称マスターの表示
@@ -465,8 +456,7 @@ Partial Public Class mFrmDENP_DISP
     '***************************************
     Private Sub subUrtzm334_Name_Disp()
         Dim intWK As Integer
-        Dim rTemp34 As FrmDenp_Disp_通常 = New FrmDenp_Disp_通常()     ' Templateの生成
-        MrsDENP.Template = rTemp34
+        MrsDENP.Template = New FrmDenp_Disp_通常()     ' Templateの生成
         'プロパティー
         Call subALL_Set(表示G.売上掛売34)
 
@@ -508,8 +498,7 @@ Partial Public Class mFrmDENP_DISP
     Private Sub subSitzm36_Name_Disp()
         Dim intWK As Integer
 
-        Dim rTemp36 As FrmDenp_Disp_通常 = New FrmDenp_Disp_通常()     ' Templateの生成
-        MrsDENP.Template = rTemp36
+        MrsDENP.Template = New FrmDenp_Disp_通常()     ' Templateの生成
         'プロパティー
         Call subALL_Set(表示G.仕入掛入36)
         '名称マスターの非表示
@@ -536,8 +525,7 @@ Partial Public Class mFrmDENP_DISP
     '***************************************
     Private Sub subSitzm236_Name_Disp()
         Dim intWK As Integer
-        Dim rTemp36 As FrmDenp_Disp_通常 = New FrmDenp_Disp_通常()     ' Templateの生成
-        MrsDENP.Template = rTemp36
+        MrsDENP.Template = New FrmDenp_Disp_通常()     ' Templateの生成
         'プロパティー
         Call subALL_Set(表示G.仕入掛入36)
         '名称マスターの非表示
@@ -597,8 +585,7 @@ Partial Public Class mFrmDENP_DISP
     Private Sub subSitzm336_Name_Disp()
         Dim intWK As Integer
 
-        Dim rTemp36 As FrmDenp_Disp_通常 = New FrmDenp_Disp_通常()     ' Templateの生成
-        MrsDENP.Template = rTemp36
+        MrsDENP.Template = New FrmDenp_Disp_通常()     ' Templateの生成
         'プロパティー
         Call subALL_Set(表示G.仕入掛入36)
         ' Field 9 is relabelled here instead of being hidden as in the other purchase variants.
@@ -621,8 +608,7 @@ Partial Public Class mFrmDENP_DISP
     Private Sub subIdotz38_01_Name_Disp()
         Dim intWK As Integer
 
-        Dim rTemp38 As FrmDenp_Disp_通常 = New FrmDenp_Disp_通常()     ' Templateの生成
-        MrsDENP.Template = rTemp38
+        MrsDENP.Template = New FrmDenp_Disp_通常()     ' Templateの生成
         'プロパティー
         Call subALL_Set(表示G.移動配分38_01)
 
@@ -657,8 +643,7 @@ Partial Public Class mFrmDENP_DISP
         Dim intWK As Integer
 
 
-        Dim rTemp38 As FrmDenp_Disp_通常 = New FrmDenp_Disp_通常()     ' Templateの生成
-        MrsDENP.Template = rTemp38
+        MrsDENP.Template = New FrmDenp_Disp_通常()     ' Templateの生成
         'プロパティー
         Call subALL_Set(表示G.移動配分38_03)
         '名称マスターの非表示
@@ -693,8 +678,7 @@ Partial Public Class mFrmDENP_DISP
     Private Sub subIdotz38_11_Name_Disp()
         Dim intWK As Integer
 
-        Dim rTemp38 As FrmDenp_Disp_通常 = New FrmDenp_Disp_通常()     ' Templateの生成
-        MrsDENP.Template = rTemp38
+        MrsDENP.Template = New FrmDenp_Disp_通常()     ' Templateの生成
         'プロパティー
         Call subALL_Set(表示G.移動配分38_11)
 
@@ -728,8 +712,7 @@ Partial Public Class mFrmDENP_DISP
     Private Sub subIdotz38_12_Name_Disp()
         Dim intWK As Integer
 
-        Dim rTemp38 As FrmDenp_Disp_通常 = New FrmDenp_Disp_通常()     ' Templateの生成
-        MrsDENP.Template = rTemp38
+        MrsDENP.Template = New FrmDenp_Disp_通常()     ' Templateの生成
         'プロパティー
         Call subALL_Set(表示G.移動配分38_12)
 

@@ -445,13 +445,11 @@ Partial Public Class mFrmDENP_DISP
     Private Function FncSIIRE_Get(ByVal intSIIRE As Integer) As String
 
         Dim drDATA As DataRow
-        Dim vntKEY(0) As Object
-        vntKEY(0) = intSIIRE
         ' Rows.Find needs gdtbSIIRE to have a primary key. Otherwise it throws
         ' MissingPrimaryKeyException.
-        drDATA = gdtbSIIRE.Rows.Find(vntKEY(0))
+        drDATA = gdtbSIIRE.Rows.Find(intSIIRE)
 
-        If drDATA Is Nothing = True Then
+        If drDATA Is Nothing Then
             FncSIIRE_Get = ""
         Else
             ' A missing supplier gives an empty string. A found name is cut to its first 20

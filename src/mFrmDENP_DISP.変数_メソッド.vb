@@ -610,14 +610,11 @@ Partial Public Class mFrmDENP_DISP
     Private Function FncGet_Exec() As Boolean
         FncGet_Exec = False
 
-        Dim intCNT As Decimal = 0
         '-------------------------------------------------------------------------------
         '   処理概要  :	取得SQL文を実行する
         '   　引数　  ：　無し
         '   戻り値    ： TRUE - 正常
         '-------------------------------------------------------------------------------
-
-        intCNT = 0
 
         ' Repaints the form before the query runs, because the query blocks the UI thread until it
         ' returns.
@@ -628,8 +625,6 @@ Partial Public Class mFrmDENP_DISP
 
         ' The grid is cleared only after the query succeeded.
         MrsDENP.RowCount = 0
-
-        intCNT = mdtbData.Rows.Count
 
         ' With no rows, F12 is cleared and the function returns False, its initial value, after
         ' the message.
@@ -783,7 +778,6 @@ Partial Public Class mFrmDENP_DISP
     Private Function Fncバイトカット(ByVal strDATA As String, ByVal intBYTE As Integer) As String
 
         Dim strMOJI As String = ""
-        Dim MS_Job As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
         Dim byt() As Byte
         Dim intMOJI As Integer = 0
 
@@ -791,22 +785,22 @@ Partial Public Class mFrmDENP_DISP
         ' empty string return "".
         If strDATA = Nothing Then
         Else
-            intMOJI = MS_Job.GetByteCount(strDATA)
+            intMOJI = Shift_JIS.GetByteCount(strDATA)
             'バイト数が同じトーゲット以下ならカットなし
             If intMOJI <= intBYTE Then
                 strMOJI = strDATA
             Else
                 'トーゲットをバイトに変換
-                byt = MS_Job.GetBytes(strDATA)
+                byt = Shift_JIS.GetBytes(strDATA)
                 'カットトーゲットに文字を作成
-                strMOJI = MS_Job.GetString(byt, 0, intBYTE)
+                strMOJI = Shift_JIS.GetString(byt, 0, intBYTE)
 
                 '2017/01/09 Ⅰ.2.DB文字列カット Start -----------------------------------------
                 If strMOJI.EndsWith("・") Then
                     ' A trailing "・" is taken to be half of a two-byte character split by the cut.
                     ' The bytes are decoded again one byte shorter, so the result stays within
                     ' intBYTE bytes.
-                    strMOJI = MS_Job.GetString(byt, 0, intBYTE - 1)
+                    strMOJI = Shift_JIS.GetString(byt, 0, intBYTE - 1)
                 End If
                 '2017/01/09 ----------------------------------------------------------- End --
             End If

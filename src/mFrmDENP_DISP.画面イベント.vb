@@ -102,24 +102,24 @@ Partial Public Class mFrmDENP_DISP
 
         gintIni会社 = CInt(gobjCommDB.Xml初期設定.Xml会社)
         gintIni店舗 = CInt(gobjCommDB.Xml初期設定.Xml店舗)
-        gstrIni名称 = CStr(gobjCommDB.Xml初期設定.Xml名称)
+        gstrIni名称 = gobjCommDB.Xml初期設定.Xml名称
 
         gintIni端末 = CInt(gobjCommDB.Xml初期設定.Xml端末)
-        gstrIni端末名称 = CStr(gobjCommDB.Xml初期設定.Xml端末名称)
+        gstrIni端末名称 = gobjCommDB.Xml初期設定.Xml端末名称
         glngIni担当者 = CLng(gobjCommDB.Xml初期設定.Xml担当者)
         gintInt複数起動 = CInt(gobjCommDB.Xml初期設定.Xml複数起動)
-        gstrIniオラクル = CStr(gobjCommDB.Xml初期設定.Xmlオラクル)
+        gstrIniオラクル = gobjCommDB.Xml初期設定.Xmlオラクル
 
-        gstrIniCSV_READ_PATH = CStr(gobjCommDB.Xml初期設定.XmlCSV_READ_PATH)
-        gstrIniCSV_READ_PATHLast = CStr(gobjCommDB.Xml初期設定.XmlCSV_READ_PATHLast)
+        gstrIniCSV_READ_PATH = gobjCommDB.Xml初期設定.XmlCSV_READ_PATH
+        gstrIniCSV_READ_PATHLast = gobjCommDB.Xml初期設定.XmlCSV_READ_PATHLast
         gintIniCSV_READ_Last = CInt(gobjCommDB.Xml初期設定.XmlCSV_READ_Last)
-        gstrIniCSV_WRITE_PATH = CStr(gobjCommDB.Xml初期設定.XmlCSV_WRITE_PATH)
-        gstrIniCSV_WRITE_PATHLast = CStr(gobjCommDB.Xml初期設定.XmlCSV_WRITE_PATHLast)
+        gstrIniCSV_WRITE_PATH = gobjCommDB.Xml初期設定.XmlCSV_WRITE_PATH
+        gstrIniCSV_WRITE_PATHLast = gobjCommDB.Xml初期設定.XmlCSV_WRITE_PATHLast
         gintIniCSV_WRITE_Last = CInt(gobjCommDB.Xml初期設定.XmlCSV_WRITE_Last)
-        gstrIniEXCEL_PATH = CStr(gobjCommDB.Xml初期設定.XmlEXCEL_PATH)
-        gstrIniPDF_PATH = CStr(gobjCommDB.Xml初期設定.XmlPDF_PATH)
-        gstrIniLOG_PATH = CStr(gobjCommDB.Xml初期設定.XmlLOG_PATH)
-        gstrIniLOG = CStr(gobjCommDB.Xml初期設定.XmlLOG)
+        gstrIniEXCEL_PATH = gobjCommDB.Xml初期設定.XmlEXCEL_PATH
+        gstrIniPDF_PATH = gobjCommDB.Xml初期設定.XmlPDF_PATH
+        gstrIniLOG_PATH = gobjCommDB.Xml初期設定.XmlLOG_PATH
+        gstrIniLOG = gobjCommDB.Xml初期設定.XmlLOG
 
         gintIni端末Level = CInt(gobjCommDB.Xml初期設定.Xml端末Level)
         gintIni担当Level = CInt(gobjCommDB.Xml初期設定.Xml担当Level)
@@ -134,31 +134,24 @@ Partial Public Class mFrmDENP_DISP
         '初期値取得
         '----------------------------------------------------------------------------
         '-->数値入力項目区画　－相殺処理店舗固定
-        Dim objSNAME As clsSNAME.mclsSNAME
         gintSyohnTenpoLock = 0
-        objSNAME = gobjSName
-        ' objSNAME is the same object as gobjSName, so slot 0 of the shared lookup is overwritten
-        ' here. The second lookup below reuses that slot.
-        objSNAME.mudtSNAME(0).mintKAISYA = gintIni会社
-        objSNAME.mudtSNAME(0).mintMAIN = 999
-        objSNAME.mudtSNAME(0).mlngSUB = 40
-        If objSNAME.fncその他名_get() Then
+        ' Slot 0 of the shared lookup is overwritten here. The second lookup below reuses that slot.
+        gobjSName.mudtSNAME(0).mintKAISYA = gintIni会社
+        gobjSName.mudtSNAME(0).mintMAIN = 999
+        gobjSName.mudtSNAME(0).mlngSUB = 40
+        If gobjSName.fncその他名_get() Then
             ' Convert.ToInt32 rounds a decimal half to even, so 2.5 becomes 2 and 3.5 becomes 4. A
             ' value beyond Int32 range throws. If the lookup fails, the default of 0 is kept.
-            gintSyohnTenpoLock = Convert.ToInt32(objSNAME.mudtSNAME(0).mdecVALUE1)
+            gintSyohnTenpoLock = Convert.ToInt32(gobjSName.mudtSNAME(0).mdecVALUE1)
         End If
-        ' This clears only the local reference. gobjSName itself stays set.
-        objSNAME = Nothing
         '-->数値入力項目区画
         gint払い除外店舗 = 0
-        objSNAME = gobjSName
-        objSNAME.mudtSNAME(0).mintKAISYA = gintIni会社
-        objSNAME.mudtSNAME(0).mintMAIN = 999
-        objSNAME.mudtSNAME(0).mlngSUB = 337
-        If objSNAME.fncその他名_get() Then
-            gint払い除外店舗 = Convert.ToInt32(objSNAME.mudtSNAME(0).mdecVALUE1)
+        gobjSName.mudtSNAME(0).mintKAISYA = gintIni会社
+        gobjSName.mudtSNAME(0).mintMAIN = 999
+        gobjSName.mudtSNAME(0).mlngSUB = 337
+        If gobjSName.fncその他名_get() Then
+            gint払い除外店舗 = Convert.ToInt32(gobjSName.mudtSNAME(0).mdecVALUE1)
         End If
-        objSNAME = Nothing
 
         ' Control setup runs after the settings and lookups above are loaded.
         Call mfrm_Load_Sub()
@@ -215,11 +208,6 @@ Partial Public Class mFrmDENP_DISP
 
         With Me.MrsDENP
             .ScrollBars = ScrollBars.Vertical         ' スクロールバーを表示する
-            'MultiRowのスタイル
-            Dim ary(1) As Color
-            ary(0) = Color.White
-            ary(1) = Color.FromArgb(192, 255, 255)
-
         End With
 
     End Sub

@@ -152,7 +152,7 @@ Partial Public Class mFrmDENP_DISP
     ''' Only KUBN 1 and 2 have a name here. Any other value gives a single space, not an empty
     ''' string.
     ''' </summary>
-    Private Overloads Function Fnc33KUBN_To_Name(ByVal intKubn As Integer) As String
+    Private Function Fnc33KUBN_To_Name(ByVal intKubn As Integer) As String
         Dim strKubn_Nm As String
 
         ' A single space is the fallback for unknown codes, which matches the NVL defaults used

@@ -58,9 +58,7 @@ Partial Public Class mFrmDENP_DISP
         ' loop needs strEL_39 to hold at least 16 entries, and the template to have 16 header
         ' cells.
         Dim intLoopCnt  As Integer
-        Dim ItmTemp     As FrmDenp_Disp_通常
-        ItmTemp = New FrmDenp_Disp_通常
-        MrsDENP.Template = ItmTemp
+        MrsDENP.Template = New FrmDenp_Disp_通常
 
         subALL_Set(7)
         For intLoopCnt = 1 To 15
@@ -88,10 +86,7 @@ Partial Public Class mFrmDENP_DISP
     Private Sub sub売掛入金40_Name_Disp()
         ' The 入払 template has 10 header cells, so only strEL_40 entries 0 to 9 are used.
         Dim intLoopCnt  As Integer
-        Dim ItmTemp     As FrmDenp_Disp_入払
-
-        ItmTemp = New FrmDenp_Disp_入払
-        MrsDENP.Template = ItmTemp
+        MrsDENP.Template = New FrmDenp_Disp_入払
         subALL_Set(8)
         For intLoopCnt = 1 To 15
             Select Case intLoopCnt
@@ -120,9 +115,7 @@ Partial Public Class mFrmDENP_DISP
         ' Same template as sub売掛入金40_Name_Disp, but field 3 is hidden too and the sales-class name
         ' is not shown.
         Dim intLoopCnt  As Integer
-        Dim ItmTemp     As FrmDenp_Disp_入払
-        ItmTemp = New FrmDenp_Disp_入払
-        MrsDENP.Template = ItmTemp
+        MrsDENP.Template = New FrmDenp_Disp_入払
         subALL_Set(9)
         For intLoopCnt = 1 To 15
             Select Case intLoopCnt
@@ -151,9 +144,7 @@ Partial Public Class mFrmDENP_DISP
     Private Sub subtrtzm71_Name_Disp()
         ' Shows more header fields than the other layouts. Only fields 7, 8, 11 and 14 are hidden.
         Dim intLoopCnt  As Integer
-        Dim ItmTemp     As FrmDenp_Disp_通常
-        ItmTemp = New FrmDenp_Disp_通常
-        MrsDENP.Template = ItmTemp
+        MrsDENP.Template = New FrmDenp_Disp_通常
 
         subALL_Set(10)
         For intLoopCnt = 1 To 15
@@ -180,10 +171,7 @@ Partial Public Class mFrmDENP_DISP
     '/*****************************************************************************************************************/
     Private Sub sub経費伝票151_Name_Disp()
         Dim intLoopCnt As Integer
-        Dim ItmTemp As FrmDenp_Disp_入払
-
-        ItmTemp = New FrmDenp_Disp_入払
-        MrsDENP.Template = ItmTemp
+        MrsDENP.Template = New FrmDenp_Disp_入払
 
         subALL_Set(11)
 
@@ -211,10 +199,7 @@ Partial Public Class mFrmDENP_DISP
     '/*****************************************************************************************************************/
     Private Sub sub商品組替81_Name_Disp()
         Dim intLoopCnt As Integer
-        Dim ItmTemp As FrmDenp_Disp_通常
-
-        ItmTemp = New FrmDenp_Disp_通常
-        MrsDENP.Template = ItmTemp
+        MrsDENP.Template = New FrmDenp_Disp_通常
 
         subALL_Set(12)
         For intLoopCnt = 1 To 15
@@ -277,10 +262,7 @@ Partial Public Class mFrmDENP_DISP
         ' Header cells are set by name. CH06 to CH10 keep the template's own text, and strEL_87
         ' needs at least 11 entries.
         Dim intLoopCnt  As Integer
-        Dim ItmTemp     As FrmDENP_Disp_受注
-
-        ItmTemp = New FrmDENP_Disp_受注
-        MrsDENP.Template = ItmTemp
+        MrsDENP.Template = New FrmDENP_Disp_受注
 
         subALL_Set(13)
         For intLoopCnt = 1 To 15
@@ -430,7 +412,7 @@ Partial Public Class mFrmDENP_DISP
                 ' to its last 6 characters. For example, 123 gives "   123" and the cell shows
                 ' "エラー   123". A code of 7 or more digits loses its leading digits: 1234567 shows
                 ' as "234567".
-                MrsDENP.Item(intRecCnt, "SIIRE").Value = CStr("エラー   " & Strings.Right(Format(CInt(Row("SIIRE")), "   #####0"), 6))
+                MrsDENP.Item(intRecCnt, "SIIRE").Value = "エラー   " & Strings.Right(Format(CInt(Row("SIIRE")), "   #####0"), 6)
             Else
                 ' A code of 0 shows as "0", because the last digit placeholder is a zero.
                 MrsDENP.Item(intRecCnt, "SIIRE").Value = Format(CInt(Row("SIIRE")), "#####0")
