@@ -8,11 +8,11 @@ Partial Public Class mFrmDENP_DISP
     '画面左下のファンクションキーの機能を指定する定数
 
     ''=========================================================================================================
-    ''-- 335移動入力用サブルーチン群
+    ''-- 336仕入表示用サブルーチン群
     ''=========================================================================================================
     ''''=====================================================================================
     '''' <summary>
-    '''' 335 商品受払情報 表示処理
+    '''' 336 仕入伝票 表示処理
     '''' </summary>
     ''''-------------------------------------------------------------------------------------
     Private Sub subSitzm336_Display()
@@ -52,7 +52,7 @@ Partial Public Class mFrmDENP_DISP
             intKubn = CInt(drDataRow.Item("KUBN"))
             'ヘッダ項目出力
             If intRowCnt = 0 Then
-                ' Header boxes are filled from the first row only. In the 71 query the header
+                ' Header boxes are filled from the first row only. In the 336 query the header
                 ' columns come from the single joined D row, so every row carries the same values.
                 subSITZM336_Display_Head(drDataRow)
             End If
